@@ -272,7 +272,7 @@ Public Class FrmPrincipale
             If Carattere = "R" Or Carattere = "r" Then
 
                 ' Adding 2 to j skips the letter and "=". Three characters are enough for any
-                ' channel value from 0 to 255.
+                ' channel value from 0 to 255; Val reads only the leading digits, so "56]" gives 56.
                 Red_ = Val(Str(Mid(setto_colors_, j + 2, 3)))
 
                 Exit For
@@ -301,7 +301,7 @@ Public Class FrmPrincipale
 
             If Carattere = "B" Or Carattere = "b" Then
 
-                Blue_ = Val(Str(Mid(setto_colors_, j + 2, 3)))
+                Blue_ = Val(Mid(setto_colors_, j + 2, 3))
 
                 Exit For
 

@@ -213,8 +213,8 @@ namespace Colors2
             int min = (int)ValueRed.Value;
             min = min < 0 ? 0 : (min > 255 ? 255 : min);
 
-            UpdateColorText();
             UpdateTrackBar(ValueRed, trackBarRed, Color.FromArgb(min, 0, 0));
+            UpdateColorText();
         }
 
         private void ValueGreen_ValueChanged(object sender, EventArgs e)
@@ -222,8 +222,8 @@ namespace Colors2
             int min = (int)ValueGreen.Value;
             min = min < 0 ? 0 : (min > 255 ? 255 : min);
 
-            UpdateColorText();
             UpdateTrackBar(ValueGreen, trackBarGreen, Color.FromArgb(0, min, 0));
+            UpdateColorText();
         }
 
         private void ValueBlue_ValueChanged(object sender, EventArgs e)
@@ -231,8 +231,8 @@ namespace Colors2
             int min = (int)ValueBlue.Value;
             min = min < 0 ? 0 : (min > 255 ? 255 : min);
 
-            UpdateColorText();
             UpdateTrackBar(ValueBlue, trackBarBlue, Color.FromArgb(0, 0, min));
+            UpdateColorText();
         }
 
         private void ValueCyan_ValueChanged(object sender, EventArgs e)
@@ -241,8 +241,8 @@ namespace Colors2
             // CMYK inputs are percentages, so the clamp is 0..100, not 0..255.
             min = min < 0 ? 0 : (min > 100 ? 100 : min);
 
-            UpdateColorText();
             UpdateTrackBar(ValueCyan, trackBarCyan, Color.FromArgb((100 - min) * 255 / 100, 255, 255));
+            UpdateColorText();
         }
 
         private void ValueMagenta_ValueChanged(object sender, EventArgs e)
@@ -250,8 +250,8 @@ namespace Colors2
             int min = (int)ValueMagenta.Value;
             min = min < 0 ? 0 : (min > 100 ? 100 : min);
 
-            UpdateColorText();
             UpdateTrackBar(ValueMagenta, trackBarMagenta, Color.FromArgb(255, (100 - min) * 255 / 100, 255));
+            UpdateColorText();
         }
 
         private void ValueYellow_ValueChanged(object sender, EventArgs e)
@@ -259,8 +259,8 @@ namespace Colors2
             int min = (int)ValueYellow.Value;
             min = min < 0 ? 0 : (min > 100 ? 100 : min);
 
-            UpdateColorText();
             UpdateTrackBar(ValueYellow, trackBarYellow, Color.FromArgb(255, 255, (100 - min) * 255 / 100));
+            UpdateColorText();
         }
 
         private void ValueBlack_ValueChanged(object sender, EventArgs e)
@@ -268,8 +268,8 @@ namespace Colors2
             int min = (int)ValueBlack.Value;
             min = min < 0 ? 0 : (min > 100 ? 100 : min);
 
-            UpdateColorText();
             UpdateTrackBar(ValueBlack, trackBarBlack, Color.FromArgb((100 - min) * 255 / 100, (100 - min) * 255 / 100, (100 - min) * 255 / 100));
+            UpdateColorText();
         }
 
         private void ValueHue_ValueChanged(object sender, EventArgs e)
@@ -278,8 +278,8 @@ namespace Colors2
             // Hue is in degrees, 0..360, matching trackBarHue.Maximum.
             val = val < 0 ? 0 : (val > 360 ? 360 : val);
 
-            UpdateColorText();
             UpdateTrackBar(ValueHue, trackBarHue, ColorFromHSL(val, 100, 50));
+            UpdateColorText();
         }
 
         private void ValueSaturation_ValueChanged(object sender, EventArgs e)
@@ -287,8 +287,8 @@ namespace Colors2
             int val = (int)ValueSaturation.Value;
             val = val < 0 ? 0 : (val > 100 ? 100 : val);
 
-            UpdateColorText();
             UpdateTrackBar(ValueSaturation, trackBarSaturation, ColorFromHSL(0, val, 50));
+            UpdateColorText();
         }
 
         private void ValueLightness_ValueChanged(object sender, EventArgs e)
@@ -296,8 +296,8 @@ namespace Colors2
             int min = (int)ValueLightness.Value;
             min = min < 0 ? 0 : (min > 100 ? 100 : min);
 
-            UpdateColorText();
             UpdateTrackBar(ValueLightness, trackBarLightness, ColorFromHSL(0, 100, min));
+            UpdateColorText();
         }
         #endregion
 
@@ -364,10 +364,7 @@ namespace Colors2
                 case "CMYK":
                     // CMYK percentages become RGB as 255*(1-C)*(1-K) per channel. C=0, M=100,
                     // Y=100, K=0 gives 255,0,0, which packs to 16711680.
-                    _color =
-                        (int)Math.Floor(255 * ((100 - trackBarCyan.Value) / 100.0f) * ((100 - trackBarBlack.Value) / 100.0f)) * 256 * 256 +
-                        (int)Math.Floor(255 * ((100 - trackBarMagenta.Value) / 100.0f) * ((100 - trackBarBlack.Value) / 100.0f)) * 256 +
-                        (int)Math.Floor(255 * ((100 - trackBarYellow.Value) / 100.0f) * ((100 - trackBarBlack.Value) / 100.0f));
+                    _color = CMYKToInt(trackBarCyan.Value, trackBarMagenta.Value, trackBarYellow.Value, trackBarBlack.Value);
 
                     break;
                 case "RGB":
@@ -450,7 +447,7 @@ namespace Colors2
         /// </summary>
         private void UpdateNumber(NumericUpDown number, TrackBar bar, Color color)
         {
-            number.Text = bar.Value + "";
+            number.Value = bar.Value;
             number.BackColor = color;
         }
 
@@ -515,6 +512,17 @@ namespace Colors2
         #endregion
 
         #region Color Functions
+
+        /// <summary>
+        /// CMYK percentages to the packed RGB value, 255*(1-C)*(1-K) per channel.
+        /// </summary>
+        private static int CMYKToInt(int c, int m, int y, int k)
+        {
+            return
+                (int)Math.Floor(255 * ((100 - c) / 100.0f) * ((100 - k) / 100.0f)) * 256 * 256 +
+                (int)Math.Floor(255 * ((100 - m) / 100.0f) * ((100 - k) / 100.0f)) * 256 +
+                (int)Math.Floor(255 * ((100 - y) / 100.0f) * ((100 - k) / 100.0f));
+        }
 
         /// <summary>
         /// Drops alpha. Only R, G and B go into the packed value.
@@ -790,7 +798,7 @@ namespace Colors2
             if (input.StartsWith("rgb("))
             {
                 typeColor = "RGB";
-                int[] mi_input = this.ExtractInteger(input);
+                int[] mi_input = this.ExtractInteger(input.Substring(3));
                 int count = mi_input.Count();
 
                 if (count == 3)
@@ -799,12 +807,15 @@ namespace Colors2
                     // reset to opaque.
                     _color = ColorToInt(Color.FromArgb(mi_input[count - 3], mi_input[count - 2], mi_input[count - 1]));
                     _alpha = 255;
+                    trackBarAlpha.Value = _alpha;
+                    ValueAlpha.Value = _alpha;
+                    UpdateColorText();
                 }
             }
             else if (input.StartsWith("argb("))
             {
                 typeColor = "ARGB";
-                int[] mi_input = this.ExtractInteger(input);
+                int[] mi_input = this.ExtractInteger(input.Substring(4));
                 int count = mi_input.Count();
 
                 if (count == 4)
@@ -812,6 +823,9 @@ namespace Colors2
                     // The first integer is alpha and the last three are R, G and B.
                     _color = ColorToInt(Color.FromArgb(mi_input[count - 3], mi_input[count - 2], mi_input[count - 1]));
                     _alpha = mi_input[0];
+                    trackBarAlpha.Value = _alpha;
+                    ValueAlpha.Value = _alpha;
+                    UpdateColorText();
                 }
             }
             else if (input.StartsWith("hsl("))
@@ -843,7 +857,17 @@ namespace Colors2
             }
             else if (input.StartsWith("cmyk("))
             {
-                this.ExtractInteger(input);
+                typeColor = "CMYK";
+                int[] mi_input = this.ExtractInteger(input.Substring(4));
+
+                if (mi_input.Count() == 4)
+                {
+                    _color = CMYKToInt(mi_input[0], mi_input[1], mi_input[2], mi_input[3]);
+                    _alpha = 255;
+                    trackBarAlpha.Value = _alpha;
+                    ValueAlpha.Value = _alpha;
+                    UpdateColorText();
+                }
             }
             else if (input.StartsWith("#"))
             {
