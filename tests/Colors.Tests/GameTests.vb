@@ -134,16 +134,14 @@ Public Class GameTests
     Public Sub ExitEndsTheProgram()
         Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "App.exe")
         Using app = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
-            Dim button As String = Nothing
-            For i = 1 To 100
-                If button IsNot Nothing Then Exit For
-                Threading.Thread.Sleep(200)
-                button = Run("xwininfo", "-root -tree").Split(vbLf).Where(Function(l) l.Contains("""خروج""")).
+            ' Clicks the exit button, found by its text, until the game has shown it and ended.
+            For i = 1 To 50
+                Dim button = Run("xwininfo", "-root -tree").Split(vbLf).Where(Function(l) l.Contains("""خروج""")).
                     Select(Function(l) l.Trim().Split(" "c)(0)).FirstOrDefault()
+                If button IsNot Nothing Then Run("xdotool", "mousemove --window " & button & " 5 5 click 1")
+                If app.WaitForExit(300) Then Exit For
             Next
-            Assert.NotNull(button)
-            Run("xdotool", "mousemove --window " & button & " 5 5 click 1")
-            Assert.True(app.WaitForExit(10000))
+            If Not app.HasExited Then app.Kill()
             Assert.Equal(0, app.ExitCode)
         End Using
     End Sub
