@@ -1,5 +1,3 @@
-Imports Colors
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class GameTests

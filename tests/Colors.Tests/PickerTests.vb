@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Colors
-
 Public Class PickerTests
     Implements IDisposable
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the forms as a user does: raises a control's own click and mouse events, and answers
 ''' the modal windows that a step opens.
