@@ -1,5 +1,4 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class GameTests
     Implements IDisposable
 

@@ -194,4 +194,53 @@ public class ConverterTests : IDisposable
         }
         Assert.Equal("65535", Get<Label>("ClipboardValue").Text);
     }
+
+    [Fact]
+    public void RgbBecomesCmykAndHsl()
+    {
+        var cases = new[]
+        {
+            new[] { "#FF0080", "(0, 100, 50, 0)", "(330, 100, 50)" },
+            new[] { "#000080", "(100, 100, 0, 50)", "(240, 100, 25)" },
+            new[] { "#808080", "(0, 0, 0, 50)", "(0, 0, 50)" },
+            new[] { "#FFFFFF", "(0, 0, 0, 0)", "(0, 0, 100)" },
+        };
+        foreach (string[] c in cases)
+        {
+            Type(c[0]);
+            Assert.Equal(c[1] + " " + c[2], Get<Label>("cmykValue").Text + " " + Get<Label>("hslValue").Text);
+        }
+    }
+
+    [Fact]
+    public void HslBecomesRgb()
+    {
+        foreach (string[] c in new[] { new[] { "hsl(240, 100, 25)", "#000080" }, new[] { "hsl(60, 100, 75)", "#FFFF80" }, new[] { "hsl(0, 0, 50)", "#808080" } })
+        {
+            Type(c[0]);
+            Assert.Equal(c[1], Get<Label>("HexValue").Text);
+        }
+    }
+
+    [Fact]
+    public void HexAndHexWithAlpha()
+    {
+        foreach (string[] c in new[] { new[] { "#f80", "#FFFF8800" }, new[] { "#8f80", "#88FF8800" }, new[] { "#123456", "#FF123456" }, new[] { "#12345678", "#12345678" } })
+        {
+            Type(c[0]);
+            Assert.Equal(c[1], Get<Label>("HexaValue").Text);
+            Assert.Equal(Convert.ToInt32(c[1].Substring(1, 2), 16), Get<TrackBar>("trackBarAlpha").Value);
+        }
+    }
+
+    [Fact]
+    public void CmykSlidersGiveTheirColour()
+    {
+        Show("CMYK");
+        Slide("trackBarCyan", 50);
+        Slide("trackBarMagenta", 0);
+        Slide("trackBarYellow", 0);
+        Slide("trackBarBlack", 50);
+        Assert.Equal("(63, 127, 127)", Get<Label>("rgbValue").Text);
+    }
 }
