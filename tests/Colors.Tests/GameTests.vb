@@ -1,4 +1,5 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class GameTests
     Implements IDisposable
 
