@@ -272,7 +272,7 @@ Public Class FrmPrincipale
             If Carattere = "R" Or Carattere = "r" Then
 
                 ' Adding 2 to j skips the letter and "=". Three characters are enough for any
-                ' channel value from 0 to 255; Val reads only the leading digits, so "56]" gives 56.
+                ' channel value from 0 to 255.
                 Red_ = Val(Str(Mid(setto_colors_, j + 2, 3)))
 
                 Exit For
@@ -301,6 +301,8 @@ Public Class FrmPrincipale
 
             If Carattere = "B" Or Carattere = "b" Then
 
+                ' Blue's three characters can take in the closing "]", as in "56]": Val reads only the
+                ' leading digits.
                 Blue_ = Val(Mid(setto_colors_, j + 2, 3))
 
                 Exit For

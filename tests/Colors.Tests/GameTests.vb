@@ -9,6 +9,10 @@ Public Class GameTests
         Return {Game.p1, Game.p2, Game.p3, Game.p4, Game.p5, Game.p6, Game.p7, Game.p8, Game.p9}
     End Function
 
+    Private Function Numbers() As Label()
+        Return {Game.Label3, Game.Label4, Game.Label5, Game.Label6, Game.Label7, Game.Label8, Game.Label9, Game.Label10, Game.Label11}
+    End Function
+
     Private Function Board() As String
         Return String.Join(",", Tiles().Select(Function(p) p.Tag))
     End Function
@@ -58,10 +62,9 @@ Public Class GameTests
 
     <Fact>
     Public Sub EachTileAndItsNumberFlipTheTileAndItsNeighbours()
-        Dim numbers = {Game.Label3, Game.Label4, Game.Label5, Game.Label6, Game.Label7, Game.Label8, Game.Label9, Game.Label10, Game.Label11}
         Dim flips = {"124", "1235", "236", "1457", "24568", "3569", "478", "5789", "689"}
         For i = 0 To 8
-            For Each target As Control In {Tiles()(i), numbers(i)}
+            For Each target As Control In {Tiles()(i), Numbers()(i)}
                 Dim clicked = target
                 SetBoard("RRRRRRRRY")
                 Ui.Modal(Sub() Ui.Click(clicked))
@@ -115,11 +118,10 @@ Public Class GameTests
 
     <Fact>
     Public Sub NumbersBoxShowsAndHidesTheTileNumbers()
-        Dim numbers = {Game.Label3, Game.Label4, Game.Label5, Game.Label6, Game.Label7, Game.Label8, Game.Label9, Game.Label10, Game.Label11}
         Game.CheckBox1.Checked = False
-        Assert.All(numbers, Sub(l) Assert.False(l.Visible))
+        Assert.All(Numbers(), Sub(l) Assert.False(l.Visible))
         Game.CheckBox1.Checked = True
-        Assert.All(numbers, Sub(l) Assert.True(l.Visible))
+        Assert.All(Numbers(), Sub(l) Assert.True(l.Visible))
     End Sub
 
     <Fact>
