@@ -47,7 +47,19 @@ Public Class GameTests
         AssertNewBoard()
         Assert.Equal(Color.FromArgb(255, 0, 0), CType(Game.Red.Image, Bitmap).GetPixel(30, 30))
         Assert.Equal(Color.FromArgb(255, 255, 0), CType(Game.Yellow.Image, Bitmap).GetPixel(30, 30))
+        ' The screen shows each whole tile, not only the part behind its number.
+        Application.DoEvents()
+        Assert.All(Tiles(), Sub(p) Assert.Equal(CType(p.Image, Bitmap).GetPixel(3, 3), OnScreen(p.PointToScreen(New Point(3, 3)))))
     End Sub
+
+    Private Shared Function OnScreen(ByVal at As Point) As Color
+        Using b As New Bitmap(1, 1)
+            Using g = Graphics.FromImage(b)
+                g.CopyFromScreen(at, Point.Empty, b.Size)
+            End Using
+            Return b.GetPixel(0, 0)
+        End Using
+    End Function
 
     <Fact>
     Public Sub ClickingTileFiveFlipsItsCrossAndCountsTheMove()
