@@ -18,6 +18,7 @@ Public Class PickerTests
             b.SetPixel(3, 4, Color.FromArgb(12, 34, 56))
             b.Save(ImagePath, Imaging.ImageFormat.Png)
         End Using
+        Picker.OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(ImagePath)
         Ui.Modal(Sub() Picker.ApriFile.PerformClick(),
                  Sub(dialog)
                      Part(GetType(FileDialog), Picker.OpenFileDialog1, "fileNameComboBox").Text = ImagePath
