@@ -30,14 +30,14 @@ Public Class FrmPrincipale
 
     Public Function GetColors() As List(Of String)
 
-        ' GetProperties returns every public property, including the static named colours and
-        ' instance members such as R or Name.
+        ' GetProperties returns every public property, including instance members such as R or
+        ' Name. Only the named colours, the properties of type Color, are listed.
         Dim props() = GetType(Color).GetProperties
 
         Dim lstColors As New List(Of String)
 
         For Each p As PropertyInfo In props
-            lstColors.Add(p.Name)
+            If p.PropertyType Is GetType(Color) Then lstColors.Add(p.Name)
         Next
 
         Return lstColors
@@ -128,11 +128,24 @@ Public Class FrmPrincipale
 
         Else
 
+            ' Image.FromFile throws OutOfMemoryException for a file that is not an image, as "All
+            ' files" lets the user pick. The image shown so far then stays.
+            Dim immagine As Image
+            Try
+                immagine = Image.FromFile(OpenFileDialog1.FileName)
+            Catch ex As OutOfMemoryException
+                MsgBox("Not an image: " & OpenFileDialog1.FileName, MsgBoxStyle.Exclamation, "Colors")
+                Exit Sub
+            End Try
+
             directoryDB = estrai_directory(OpenFileDialog1.FileName)
 
             Label3.Text = OpenFileDialog1.FileName
 
-            PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+            ' The image it replaces is disposed, which frees it and releases its file.
+            Dim precedente = PictureBox1.Image
+            PictureBox1.Image = immagine
+            If precedente IsNot Nothing Then precedente.Dispose()
 
             Trova = True
 

@@ -18,13 +18,18 @@ Public Class PickerTests
             b.SetPixel(3, 4, Color.FromArgb(12, 34, 56))
             b.Save(ImagePath, Imaging.ImageFormat.Png)
         End Using
-        Picker.OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(ImagePath)
-        Ui.Modal(Sub() Picker.ApriFile.PerformClick(),
-                 Sub(dialog)
-                     Part(GetType(FileDialog), Picker.OpenFileDialog1, "fileNameComboBox").Text = ImagePath
-                     CType(Part(GetType(FileDialog), Picker.OpenFileDialog1, "openSaveButton"), Button).PerformClick()
-                 End Sub)
+        Open(ImagePath)
     End Sub
+
+    ''' <summary>Opens a file through the open button; returns the texts of the message boxes shown.</summary>
+    Private Function Open(ByVal path As String) As List(Of String)
+        Picker.OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(path)
+        Return Ui.Modal(Sub() Picker.ApriFile.PerformClick(),
+                        Sub(dialog)
+                            Part(GetType(FileDialog), Picker.OpenFileDialog1, "fileNameComboBox").Text = path
+                            CType(Part(GetType(FileDialog), Picker.OpenFileDialog1, "openSaveButton"), Button).PerformClick()
+                        End Sub)
+    End Function
 
     ''' <summary>A control of the colour or file dialog's own window.</summary>
     Private Shared Function Part(ByVal type As Type, ByVal dialog As CommonDialog, ByVal name As String) As Control
@@ -43,10 +48,11 @@ Public Class PickerTests
     End Function
 
     <Fact>
-    Public Sub StartListsThePropertiesOfColor()
-        Dim names = GetType(Color).GetProperties().Select(Function(p) p.Name).ToList()
-        Assert.Equal(names, Picker.ListBoxColori.Items.Cast(Of String)())
-        Assert.Equal(names, Picker.GetColors())
+    Public Sub StartListsTheNamedColours()
+        Dim names = Picker.ListBoxColori.Items.Cast(Of String)().ToList()
+        Assert.Equal(Picker.GetColors(), names)
+        Assert.Equal(141, names.Count)
+        Assert.All(names, Sub(n) Assert.True(Color.FromName(n).IsKnownColor, n))
         Assert.Contains("Red", names)
     End Sub
 
@@ -82,6 +88,12 @@ Public Class PickerTests
         Assert.True(Picker.PictureBoxContagoggie.Enabled)
         MoveOver(0, 0)
         Assert.Equal("A=0, R=0, G=0, B=0]", Picker.Label4.Text)
+
+        Dim text = IO.Path.Combine(IO.Path.GetTempPath(), "picker.test.txt")
+        IO.File.WriteAllText(text, "not a picture")
+        Assert.Equal({"Not an image: " & text}, Open(text))
+        Assert.Equal(ImagePath, Picker.Label3.Text)
+        Assert.Equal(New Size(1000, 200), Picker.PictureBox1.Image.Size)
     End Sub
 
     <Fact>
