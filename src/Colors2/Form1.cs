@@ -490,11 +490,10 @@ namespace Colors2
                     trackBarMagenta.Value = cmyk.Item2;
                     trackBarYellow.Value = cmyk.Item3;
                     trackBarBlack.Value = cmyk.Item4;
-                    UpdateNumber(ValueCyan, trackBarCyan, Color.FromArgb(trackBarCyan.Value, 255, 255));
-                    UpdateNumber(ValueMagenta, trackBarMagenta, Color.FromArgb(255, trackBarMagenta.Value, 255));
-                    UpdateNumber(ValueYellow, trackBarYellow, Color.FromArgb(255, 255, trackBarYellow.Value));
-                    // This box shade uses raw 100-K here, in the 0..100 range.
-                    UpdateNumber(ValueBlack, trackBarBlack, Color.FromArgb(100 - trackBarBlack.Value, 100 - trackBarBlack.Value, 100 - trackBarBlack.Value));
+                    UpdateNumber(ValueCyan, trackBarCyan, Color.FromArgb((100 - trackBarCyan.Value) * 255 / 100, 255, 255));
+                    UpdateNumber(ValueMagenta, trackBarMagenta, Color.FromArgb(255, (100 - trackBarMagenta.Value) * 255 / 100, 255));
+                    UpdateNumber(ValueYellow, trackBarYellow, Color.FromArgb(255, 255, (100 - trackBarYellow.Value) * 255 / 100));
+                    UpdateNumber(ValueBlack, trackBarBlack, Color.FromArgb((100 - trackBarBlack.Value) * 255 / 100, (100 - trackBarBlack.Value) * 255 / 100, (100 - trackBarBlack.Value) * 255 / 100));
 
                     break;
                 case "HSL":
