@@ -1,6 +1,6 @@
 Namespace Colors
 Public Class Form1
-    Dim a As Integer
+    Dim redCount As Integer
     ''' <summary>
     ''' The Tag, not the image, holds the tile's colour. Any Tag other than "Red" becomes Red. The
     ''' images are copied from the hidden Red and Yellow boxes.
@@ -211,7 +211,7 @@ Public Class Form1
     ''' counters.
     ''' </summary>
     Private Sub etefaghi()
-        Dim f As Integer, t As Integer, Ref, Yel
+        Dim f As Integer, Ref, Yel
         Do
             List2.Items.Clear()
             Ref = 0
@@ -323,21 +323,21 @@ Public Class Form1
     ''' All 9 red or all 0 red is a win. The tiles are then disabled until a restart.
     ''' </summary>
     Private Sub Ghermez()
-        a = 0
-        If p1.Tag = "Red" Then a = a + 1
-        If p2.Tag = "Red" Then a = a + 1
-        If p3.Tag = "Red" Then a = a + 1
-        If p4.Tag = "Red" Then a = a + 1
-        If p5.Tag = "Red" Then a = a + 1
-        If p6.Tag = "Red" Then a = a + 1
-        If p7.Tag = "Red" Then a = a + 1
-        If p8.Tag = "Red" Then a = a + 1
-        If p9.Tag = "Red" Then a = a + 1
-        Reds.Text = a
-        ' Yellows is whatever is not red, e.g. a = 4 gives 5.
-        Yellows.Text = 9 - Val(a)
+        redCount = 0
+        If p1.Tag = "Red" Then redCount = redCount + 1
+        If p2.Tag = "Red" Then redCount = redCount + 1
+        If p3.Tag = "Red" Then redCount = redCount + 1
+        If p4.Tag = "Red" Then redCount = redCount + 1
+        If p5.Tag = "Red" Then redCount = redCount + 1
+        If p6.Tag = "Red" Then redCount = redCount + 1
+        If p7.Tag = "Red" Then redCount = redCount + 1
+        If p8.Tag = "Red" Then redCount = redCount + 1
+        If p9.Tag = "Red" Then redCount = redCount + 1
+        Reds.Text = redCount
+        ' Yellows is whatever is not red, e.g. redCount = 4 gives 5.
+        Yellows.Text = 9 - redCount
 
-        If a = 9 Or a = 0 Then
+        If redCount = 9 Or redCount = 0 Then
             MsgBox("برنده!", MsgBoxStyle.Information + _
 MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "برنده")
             p1.Enabled = False
