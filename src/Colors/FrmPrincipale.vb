@@ -65,8 +65,6 @@ Public Class FrmPrincipale
 
         RectangleShapeColore.FillColor = ColorDialog1.Color
 
-        Dim gg = ColorDialog1.Color
-
     End Sub
 
     Private Sub PictureBoxPulsante_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBoxPulsante.MouseClick
@@ -208,8 +206,6 @@ Public Class FrmPrincipale
 
         i = 0
 
-        Dim Est As Integer = 0
-
         For i = 1 To NomeLungh
 
             Carattere = Mid(NomeDir, i, 1)
@@ -218,9 +214,7 @@ Public Class FrmPrincipale
 
                 ' Mid counts from 1 and Substring counts from 0, so Substring(i) starts just after
                 ' the dot. For "a.b.png" the result is "b.png", everything after the first dot.
-                Dim esten As String = NomeDir.Substring(i, NomeLungh - i)
-
-                Return esten
+                Return NomeDir.Substring(i, NomeLungh - i)
 
             End If
 
@@ -256,21 +250,21 @@ Public Class FrmPrincipale
         Dim Carattere As String
         Dim lunghezza As Integer
 
-        Dim setto_colors_ As String
+        Dim testoColore As String
 
         ' This expects Label4 in the "A=255, R=12, ..." form. Alpha is read at fixed position 3
         ' because A always comes first.
-        setto_colors_ = Trim(Label4.Text)
+        testoColore = Trim(Label4.Text)
 
-        lunghezza = Len(setto_colors_)
+        lunghezza = Len(testoColore)
 
         For j = 1 To lunghezza
 
-            Carattere = Mid(setto_colors_, j, 1)
+            Carattere = Mid(testoColore, j, 1)
 
             If Carattere = "A" Or Carattere = "a" Then
 
-                Alpha_ = Val(Str(Mid(setto_colors_, 3, 3)))
+                Alpha_ = Val(Str(Mid(testoColore, 3, 3)))
 
                 Exit For
 
@@ -280,13 +274,13 @@ Public Class FrmPrincipale
 
         For j = 1 To lunghezza
 
-            Carattere = Mid(setto_colors_, j, 1)
+            Carattere = Mid(testoColore, j, 1)
 
             If Carattere = "R" Or Carattere = "r" Then
 
                 ' Adding 2 to j skips the letter and "=". Three characters are enough for any
                 ' channel value from 0 to 255.
-                Red_ = Val(Str(Mid(setto_colors_, j + 2, 3)))
+                Red_ = Val(Str(Mid(testoColore, j + 2, 3)))
 
                 Exit For
 
@@ -296,11 +290,11 @@ Public Class FrmPrincipale
 
         For j = 1 To lunghezza
 
-            Carattere = Mid(setto_colors_, j, 1)
+            Carattere = Mid(testoColore, j, 1)
 
             If Carattere = "G" Or Carattere = "g" Then
 
-                Green_ = Val(Str(Mid(setto_colors_, j + 2, 3)))
+                Green_ = Val(Str(Mid(testoColore, j + 2, 3)))
 
                 Exit For
 
@@ -310,13 +304,13 @@ Public Class FrmPrincipale
 
         For j = 1 To lunghezza
 
-            Carattere = Mid(setto_colors_, j, 1)
+            Carattere = Mid(testoColore, j, 1)
 
             If Carattere = "B" Or Carattere = "b" Then
 
                 ' Blue's three characters can take in the closing "]", as in "56]": Val reads only the
                 ' leading digits.
-                Blue_ = Val(Mid(setto_colors_, j + 2, 3))
+                Blue_ = Val(Mid(testoColore, j + 2, 3))
 
                 Exit For
 
@@ -380,8 +374,6 @@ Public Class FrmPrincipale
             Exit Sub
         End If
 
-        Dim Lista As New List(Of String)
-
         ' The cast requires the loaded image to be a Bitmap. PictureBox1 uses AutoSize, so mouse
         ' coordinates on the control line up one-to-one with image pixels.
         Dim Colore_ = CType(PictureBox1.Image, Bitmap).GetPixel(e.X, e.Y)
@@ -394,8 +386,6 @@ Public Class FrmPrincipale
 
         Dim j As Integer
 
-        Dim Setoo__ As String
-
         Dim coloreTrovato As String = Nothing
 
         For j = 1 To Len(Text)
@@ -406,9 +396,7 @@ Public Class FrmPrincipale
 
                 ' This keeps the text after "[", for example "A=255, R=12, G=34, B=56]", which
                 ' PictureBox1_Click then parses from Label4.
-                Setoo__ = Mid(Text, j + 1, j + 10)
-
-                coloreTrovato = Setoo__
+                coloreTrovato = Mid(Text, j + 1, j + 10)
 
                 Exit For
 
@@ -428,8 +416,6 @@ Public Class FrmPrincipale
         PictureBox2.BorderStyle = BorderStyle.Fixed3D
 
         Me.Close()
-
-        Exit Sub
     End Sub
 
     Private Sub PictureBox2_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox2.MouseHover
@@ -440,10 +426,6 @@ Public Class FrmPrincipale
 
     Private Sub PictureBox2_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox2.MouseLeave
         PictureBox2.BorderStyle = BorderStyle.None
-
-        Exit Sub
-
-
     End Sub
 End Class
 End Namespace
