@@ -210,65 +210,65 @@ namespace Colors2
         {
             // Clamped to 0..255 before it builds the box colour, because Color.FromArgb accepts
             // only 0..255 per channel.
-            int min = (int)ValueRed.Value;
-            min = min < 0 ? 0 : (min > 255 ? 255 : min);
+            int val = (int)ValueRed.Value;
+            val = val < 0 ? 0 : (val > 255 ? 255 : val);
 
-            UpdateTrackBar(ValueRed, trackBarRed, Color.FromArgb(min, 0, 0));
+            UpdateTrackBar(ValueRed, trackBarRed, Color.FromArgb(val, 0, 0));
             UpdateColorText();
         }
 
         private void ValueGreen_ValueChanged(object sender, EventArgs e)
         {
-            int min = (int)ValueGreen.Value;
-            min = min < 0 ? 0 : (min > 255 ? 255 : min);
+            int val = (int)ValueGreen.Value;
+            val = val < 0 ? 0 : (val > 255 ? 255 : val);
 
-            UpdateTrackBar(ValueGreen, trackBarGreen, Color.FromArgb(0, min, 0));
+            UpdateTrackBar(ValueGreen, trackBarGreen, Color.FromArgb(0, val, 0));
             UpdateColorText();
         }
 
         private void ValueBlue_ValueChanged(object sender, EventArgs e)
         {
-            int min = (int)ValueBlue.Value;
-            min = min < 0 ? 0 : (min > 255 ? 255 : min);
+            int val = (int)ValueBlue.Value;
+            val = val < 0 ? 0 : (val > 255 ? 255 : val);
 
-            UpdateTrackBar(ValueBlue, trackBarBlue, Color.FromArgb(0, 0, min));
+            UpdateTrackBar(ValueBlue, trackBarBlue, Color.FromArgb(0, 0, val));
             UpdateColorText();
         }
 
         private void ValueCyan_ValueChanged(object sender, EventArgs e)
         {
-            int min = (int)ValueCyan.Value;
+            int val = (int)ValueCyan.Value;
             // CMYK inputs are percentages, so the clamp is 0..100, not 0..255.
-            min = min < 0 ? 0 : (min > 100 ? 100 : min);
+            val = val < 0 ? 0 : (val > 100 ? 100 : val);
 
-            UpdateTrackBar(ValueCyan, trackBarCyan, Color.FromArgb((100 - min) * 255 / 100, 255, 255));
+            UpdateTrackBar(ValueCyan, trackBarCyan, Color.FromArgb((100 - val) * 255 / 100, 255, 255));
             UpdateColorText();
         }
 
         private void ValueMagenta_ValueChanged(object sender, EventArgs e)
         {
-            int min = (int)ValueMagenta.Value;
-            min = min < 0 ? 0 : (min > 100 ? 100 : min);
+            int val = (int)ValueMagenta.Value;
+            val = val < 0 ? 0 : (val > 100 ? 100 : val);
 
-            UpdateTrackBar(ValueMagenta, trackBarMagenta, Color.FromArgb(255, (100 - min) * 255 / 100, 255));
+            UpdateTrackBar(ValueMagenta, trackBarMagenta, Color.FromArgb(255, (100 - val) * 255 / 100, 255));
             UpdateColorText();
         }
 
         private void ValueYellow_ValueChanged(object sender, EventArgs e)
         {
-            int min = (int)ValueYellow.Value;
-            min = min < 0 ? 0 : (min > 100 ? 100 : min);
+            int val = (int)ValueYellow.Value;
+            val = val < 0 ? 0 : (val > 100 ? 100 : val);
 
-            UpdateTrackBar(ValueYellow, trackBarYellow, Color.FromArgb(255, 255, (100 - min) * 255 / 100));
+            UpdateTrackBar(ValueYellow, trackBarYellow, Color.FromArgb(255, 255, (100 - val) * 255 / 100));
             UpdateColorText();
         }
 
         private void ValueBlack_ValueChanged(object sender, EventArgs e)
         {
-            int min = (int)ValueBlack.Value;
-            min = min < 0 ? 0 : (min > 100 ? 100 : min);
+            int val = (int)ValueBlack.Value;
+            val = val < 0 ? 0 : (val > 100 ? 100 : val);
 
-            UpdateTrackBar(ValueBlack, trackBarBlack, Color.FromArgb((100 - min) * 255 / 100, (100 - min) * 255 / 100, (100 - min) * 255 / 100));
+            UpdateTrackBar(ValueBlack, trackBarBlack, Color.FromArgb((100 - val) * 255 / 100, (100 - val) * 255 / 100, (100 - val) * 255 / 100));
             UpdateColorText();
         }
 
@@ -293,10 +293,10 @@ namespace Colors2
 
         private void ValueLightness_ValueChanged(object sender, EventArgs e)
         {
-            int min = (int)ValueLightness.Value;
-            min = min < 0 ? 0 : (min > 100 ? 100 : min);
+            int val = (int)ValueLightness.Value;
+            val = val < 0 ? 0 : (val > 100 ? 100 : val);
 
-            UpdateTrackBar(ValueLightness, trackBarLightness, ColorFromHSL(0, 100, min));
+            UpdateTrackBar(ValueLightness, trackBarLightness, ColorFromHSL(0, 100, val));
             UpdateColorText();
         }
         #endregion
@@ -548,19 +548,19 @@ namespace Colors2
         private static Color ColorFromHSL(int H, int S, int L)
         {
             double C = (H / 60.0f);
-            double ssss = (S / 100.0f);
-            double L200 = (L / 100.0f);
+            double s = (S / 100.0f);
+            double l = (L / 100.0f);
 
             byte R = 0;
             byte G = 0;
             byte B = 0;
 
             // Zero saturation is a grey of value L*255, whatever the hue. For L=50 that is 128.
-            if (ssss == 0)
+            if (s == 0)
             {
-                R = (byte)Math.Round(L200 * 255);
-                G = (byte)Math.Round(L200 * 255);
-                B = (byte)Math.Round(L200 * 255);
+                R = (byte)Math.Round(l * 255);
+                G = (byte)Math.Round(l * 255);
+                B = (byte)Math.Round(l * 255);
             }
             else
             {
@@ -568,16 +568,16 @@ namespace Colors2
 
                 double h = C / 6;
 
-                if (L200 < 0.5)
+                if (l < 0.5)
                 {
-                    t2 = L200 * (1.0 + ssss);
+                    t2 = l * (1.0 + s);
                 }
                 else
                 {
-                    t2 = L200 + ssss - (L200 * ssss);
+                    t2 = l + s - (l * s);
                 }
 
-                double t1 = 2.0 * L200 - t2;
+                double t1 = 2.0 * l - t2;
 
                 // Red, green and blue sample the hue a third of a turn apart. ColorCalc wraps any
                 // result that falls outside 0..1.
@@ -618,9 +618,9 @@ namespace Colors2
         /// </summary>
         private static Color GetInverseColor(int color)
         {
-            Color _colorBase = IntToColor(color);
+            Color colorBase = IntToColor(color);
 
-            return Color.FromArgb(255 - _colorBase.R, 255 - _colorBase.G, 255 - _colorBase.B);
+            return Color.FromArgb(255 - colorBase.R, 255 - colorBase.G, 255 - colorBase.B);
         }
 
         private static string GetHEX(int color)
@@ -664,14 +664,12 @@ namespace Colors2
                 hexaInt[ind] = _hex.IndexOf(hexa8[ind]);
             }
 
-            Color c = Color.FromArgb(
+            return Color.FromArgb(
                 (hexaInt[0] * 16) + hexaInt[1],
                 (hexaInt[2] * 16) + hexaInt[3],
                 (hexaInt[4] * 16) + hexaInt[5],
                 (hexaInt[6] * 16) + hexaInt[7]
             );
-
-            return c;
         }
 
         private static Tuple<int, int, int> GetRGB(int color)
@@ -871,60 +869,60 @@ namespace Colors2
             else if (input.StartsWith("#"))
             {
                 typeColor = "Hexadecimal : ";
-                string print = input.Substring(1);
-                char[] recharged = new char[8];
+                string digits = input.Substring(1);
+                char[] widened = new char[8];
                 // Every accepted length is widened to eight AARRGGBB digits. "#f80" becomes
                 // FFFF8800, and an alpha of FF is assumed when none is given.
-                switch (print.Count())
+                switch (digits.Count())
                 {
                     case 3:
                         typeColor += "(simplyfied)";
 
-                        recharged[0] = 'F';
-                        recharged[1] = 'F';
-                        recharged[2] = print[0];
-                        recharged[3] = print[0];
-                        recharged[4] = print[1];
-                        recharged[5] = print[1];
-                        recharged[6] = print[2];
-                        recharged[7] = print[2];
+                        widened[0] = 'F';
+                        widened[1] = 'F';
+                        widened[2] = digits[0];
+                        widened[3] = digits[0];
+                        widened[4] = digits[1];
+                        widened[5] = digits[1];
+                        widened[6] = digits[2];
+                        widened[7] = digits[2];
 
                         break;
                     case 4:
                         typeColor += "(simplyfied, + alpha)";
 
-                        recharged[0] = print[0];
-                        recharged[1] = print[0];
-                        recharged[2] = print[1];
-                        recharged[3] = print[1];
-                        recharged[4] = print[2];
-                        recharged[5] = print[2];
-                        recharged[6] = print[3];
-                        recharged[7] = print[3];
+                        widened[0] = digits[0];
+                        widened[1] = digits[0];
+                        widened[2] = digits[1];
+                        widened[3] = digits[1];
+                        widened[4] = digits[2];
+                        widened[5] = digits[2];
+                        widened[6] = digits[3];
+                        widened[7] = digits[3];
 
                         break;
                     case 6:
-                        recharged[0] = 'F';
-                        recharged[1] = 'F';
-                        recharged[2] = print[0];
-                        recharged[3] = print[1];
-                        recharged[4] = print[2];
-                        recharged[5] = print[3];
-                        recharged[6] = print[4];
-                        recharged[7] = print[5];
+                        widened[0] = 'F';
+                        widened[1] = 'F';
+                        widened[2] = digits[0];
+                        widened[3] = digits[1];
+                        widened[4] = digits[2];
+                        widened[5] = digits[3];
+                        widened[6] = digits[4];
+                        widened[7] = digits[5];
 
                         break;
                     case 8:
                         typeColor += "(+ alpha)";
 
-                        recharged[0] = print[0];
-                        recharged[1] = print[1];
-                        recharged[2] = print[2];
-                        recharged[3] = print[3];
-                        recharged[4] = print[4];
-                        recharged[5] = print[5];
-                        recharged[6] = print[6];
-                        recharged[7] = print[7];
+                        widened[0] = digits[0];
+                        widened[1] = digits[1];
+                        widened[2] = digits[2];
+                        widened[3] = digits[3];
+                        widened[4] = digits[4];
+                        widened[5] = digits[5];
+                        widened[6] = digits[6];
+                        widened[7] = digits[7];
 
                         break;
                     // The array is left full of '\0', which is not in _hex, so the check below
@@ -937,7 +935,7 @@ namespace Colors2
                 bool isHexa = true;
                 string hexa = "";
 
-                foreach (char ch in recharged)
+                foreach (char ch in widened)
                 {
                     // Digits are uppercased, because _hex holds only uppercase letters.
                     char up_ch = Char.ToUpper(ch);
@@ -948,7 +946,7 @@ namespace Colors2
                     }
                     else
                     {
-                        hexa += up_ch + "";
+                        hexa += up_ch;
                     }
                 }
 
@@ -977,8 +975,8 @@ namespace Colors2
                     UpdateColorText();
 
                     _alpha = 255;
-                    trackBarAlpha.Value = 255;
-                    ValueAlpha.Value = 255;
+                    trackBarAlpha.Value = _alpha;
+                    ValueAlpha.Value = _alpha;
                 }
                 else
                 {
